@@ -200,9 +200,8 @@ Public Class Form1
     Private Sub CallConsoleApp(ByVal cmdString)
         Const appName As String = "USB_TallyController_Debug.exe"
 
-        ' The helper is looked up in the working directory, not the folder holding this program.
-        ' Starting this program from another working folder makes the lookup fail.
-        Dim appPath As String = System.Environment.CurrentDirectory & "\" & appName
+        ' The helper is looked up in the folder holding this program, whatever the working folder.
+        Dim appPath As String = My.Application.Info.DirectoryPath & "\" & appName
         Dim args As String = cmdString
 
         If System.IO.File.Exists(appPath) Then
