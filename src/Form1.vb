@@ -214,6 +214,7 @@ Public Class Form1
             ' Start returns without waiting for the helper to finish. In Test All, only the 600 ms
             ' pause separates one helper launch from the next.
             myProcess.Start()
+            myProcess.Dispose() ' releases only this program's handle; the helper keeps running
         Else
             ' A missing helper is reported, not thrown. Test All makes 35 calls, so it would show
             ' 35 modal boxes in turn.
